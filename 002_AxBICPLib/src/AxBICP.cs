@@ -11,7 +11,7 @@ namespace AxBICPLib
 	/// them leaves the designer and the runtime pointing at different classes.
 	/// </summary>
 	[ DesignTimeVisible( true ) , System.Windows.Forms.AxHost.ClsidAttribute( "{309c7b7c-5141-472b-91a3-783fbe829deb}" ) ]
-	public class AxBiCp : System.Windows.Forms.AxHost
+	public class AxBiCp : AxHost
 	{
 		/// <summary>
 		/// ocx is assigned only in AttachInterfaces. While it is null, every property and method

@@ -18,6 +18,106 @@ namespace BICPLib
 	public class BiCpClass : _DBiCp, BiCp,
 		_DBiCpEvents_Event
 	{
+		[DispId(1)]
+		public virtual extern string TextError
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(2)]
+		public virtual extern string TextWarning
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(3)]
+		public virtual extern string TextDataFileCorrupt
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(4)]
+		public virtual extern string TextPrintError
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(5)]
+		public virtual extern string TextExitMessage
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(6)]
+		public virtual extern string TextCantLoadTiff32Dll
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(7)]
+		public virtual extern string TextCantLoadBitmaniDll
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(8)]
+		public virtual extern string TextCantOpenFile
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(9)]
+		public virtual extern string TextDeleteItem
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
+		[DispId(10)]
+		public virtual extern string TextCantLoadJPEGDll
+		{
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+			[param: MarshalAs(UnmanagedType.BStr), In]
+			set;
+		}
 		/// <summary>
 		/// PreserveSig keeps these signatures as written, so no call here is rewritten into an
 		/// HRESULT-returning form. Results come back as the plain return values and ref parameters

@@ -32,6 +32,32 @@ namespace BICPLib
             m_ConnectionPointContainer = (IConnectionPointContainer)RCW;
         }
 
+        /// <summary>
+        /// Unadvises every sink helper by its cookie and releases the connection point; Init may
+        /// never have run, so nothing is held then.
+        /// </summary>
+        public void Finalize()
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (m_ConnectionPoint == null) return;
+                foreach (_DBiCpEvents_SinkHelper sink in m_aEventSinkHelpers)
+                {
+                    m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                }
+                Marshal.ReleaseComObject(m_ConnectionPoint);
+                m_ConnectionPoint = null;
+            }
+            catch (System.Exception)
+            {
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+
         public void Dispose()
         {
             this.Finalize();

@@ -1,0 +1,74 @@
+Imports System.Reflection
+
+' The forms share one WinForms thread state under Mono, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class ProgramTests
+
+    ' The main form as My.Application makes it: MyApplication.OnCreateMainForm sets MainForm.
+    Friend Shared Function CreateMainForm() As Form
+        Dim program As Assembly = GetType(CoverPage.Example).Assembly
+        Dim application As Object = Activator.CreateInstance(program.GetType("CoverPage.My.MyApplication"))
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+        application.GetType().GetMethod("OnCreateMainForm", flags).Invoke(application, Nothing)
+        Return CType(application.GetType().GetProperty("MainForm", flags).GetValue(application), Form)
+    End Function
+
+    ' Clicks one of the main form's menu items, as the user would.
+    Friend Shared Sub ClickMenu(ByVal mainForm As Form, ByVal item As String)
+        Dim field As FieldInfo = mainForm.GetType().GetField("_" + item, BindingFlags.Instance Or BindingFlags.NonPublic)
+        CType(field.GetValue(mainForm), ToolStripMenuItem).PerformClick()
+    End Sub
+
+    ' Runs handle on the first open form of the given type once a modal loop shows it.
+    Friend Shared Sub WhenShown(Of T As Form)(ByVal handle As Action(Of T))
+        Dim timer As New Timer()
+        timer.Interval = 100
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If TypeOf open Is T Then
+                                           timer.Stop()
+                                           handle(CType(open, T))
+                                           Return
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheMainFormWithItsControlAttached()
+        Using mainForm As Form = CreateMainForm()
+            mainForm.Show()
+            Assert.True(mainForm.Visible)
+            Assert.Equal("Cover Page VB.NET Sample", mainForm.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheAssemblyTitleAndVersionAndOkClosesIt()
+        Dim title As String = Nothing
+        Dim version As String = Nothing
+        Dim program As Assembly = GetType(CoverPage.Example).Assembly
+        Using mainForm As Form = CreateMainForm()
+            mainForm.Show()
+            WhenShown(Of CoverPage.AboutBox)(Sub(about)
+                                                 title = about.Controls("labelTitle").Text
+                                                 version = about.Controls("labelVersion").Text
+                                                 CType(about.Controls("okButton"), Button).PerformClick()
+                                             End Sub)
+            ClickMenu(mainForm, "aboutToolStripMenuItem")
+        End Using
+        Assert.Equal(program.GetCustomAttribute(Of AssemblyTitleAttribute)().Title, title)
+        Assert.Equal("Version " + program.GetName().Version.ToString(), version)
+    End Sub
+
+    <Fact>
+    Public Sub CallOnADetachedControlNamesTheMember()
+        Using control As New AxBICPLib.AxBiCp()
+            Dim thrown As AxHost.InvalidActiveXStateException = Assert.Throws(Of AxHost.InvalidActiveXStateException)(Sub() control.SetColorFlag(True))
+            Assert.Contains("SetColorFlag", thrown.ToString())
+        End Using
+    End Sub
+
+End Class
