@@ -20,21 +20,22 @@ Public Class ProgramTests
         CType(field.GetValue(mainForm), ToolStripMenuItem).PerformClick()
     End Sub
 
-    ' Runs handle on the first open form of the given type once a modal loop shows it.
-    Friend Shared Sub WhenShown(Of T As Form)(ByVal handle As Action(Of T))
+    ' Once a modal loop shows a form that fits, runs handle on it; dispose the timer to stop looking.
+    Friend Shared Function WhenShown(ByVal fits As Func(Of Form, Boolean), ByVal handle As Action(Of Form)) As Timer
         Dim timer As New Timer()
         timer.Interval = 100
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
-                                       If TypeOf open Is T Then
+                                       If fits(open) Then
                                            timer.Stop()
-                                           handle(CType(open, T))
+                                           handle(open)
                                            Return
                                        End If
                                    Next
                                End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
     <Fact>
     Public Sub StartShowsTheMainFormWithItsControlAttached()
@@ -52,12 +53,14 @@ Public Class ProgramTests
         Dim program As Assembly = GetType(CoverPage.Example).Assembly
         Using mainForm As Form = CreateMainForm()
             mainForm.Show()
-            WhenShown(Of CoverPage.AboutBox)(Sub(about)
-                                                 title = about.Controls("labelTitle").Text
-                                                 version = about.Controls("labelVersion").Text
-                                                 CType(about.Controls("okButton"), Button).PerformClick()
-                                             End Sub)
-            ClickMenu(mainForm, "aboutToolStripMenuItem")
+            Using WhenShown(Function(open) TypeOf open Is CoverPage.AboutBox,
+                            Sub(about)
+                                title = about.Controls("labelTitle").Text
+                                version = about.Controls("labelVersion").Text
+                                CType(about.Controls("okButton"), Button).PerformClick()
+                            End Sub)
+                ClickMenu(mainForm, "aboutToolStripMenuItem")
+            End Using
         End Using
         Assert.Equal(program.GetCustomAttribute(Of AssemblyTitleAttribute)().Title, title)
         Assert.Equal("Version " + program.GetName().Version.ToString(), version)
