@@ -47,6 +47,28 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub ExitEndsTheProgram()
+        Dim timedOut As Boolean = False
+        Using mainForm As Form = CreateMainForm()
+            ' Should the click not end the program, the form is closed after a while to end the loop.
+            Using deadline As New Timer()
+                deadline.Interval = 10000
+                AddHandler deadline.Tick, Sub()
+                                              deadline.Stop()
+                                              timedOut = True
+                                              mainForm.Close()
+                                          End Sub
+                deadline.Start()
+                Using WhenShown(Function(open) open Is mainForm, Sub(shown) ClickMenu(shown, "exitToolStripMenuItem"))
+                    Application.Run(mainForm)
+                End Using
+            End Using
+            Assert.False(timedOut)
+            Assert.True(mainForm.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsTheAssemblyTitleAndVersionAndOkClosesIt()
         Dim title As String = Nothing
         Dim version As String = Nothing
