@@ -27,14 +27,34 @@ namespace AxBICPLib
 		/// </summary>
 		protected override void SetVisibleCore(bool value)
 		{
-			MethodInfo core = typeof(Control).GetMethod("SetVisibleCore", BindingFlags.Instance | BindingFlags.NonPublic);
-			DynamicMethod call = new DynamicMethod("SetVisibleCore", null, new Type[] { typeof(Control), typeof(bool) }, typeof(Control), true);
+			CallControl("SetVisibleCore", value);
+		}
+
+		/// <summary>
+		/// Runs Control's own CreateHandle, which Mono's AxHost replaces with a throw. A form asks
+		/// for its controls' handles when the Alt key changes its keyboard cues.
+		/// </summary>
+		protected override void CreateHandle()
+		{
+			CallControl("CreateHandle");
+		}
+
+		/// <summary>
+		/// Calls Control's own method of that name on this control, passing over any override.
+		/// </summary>
+		private void CallControl(string name, params object[] arguments)
+		{
+			MethodInfo core = typeof(Control).GetMethod(name, BindingFlags.Instance | BindingFlags.NonPublic);
+			Type[] types = new Type[] { typeof(Control) }.Concat(core.GetParameters().Select(parameter => parameter.ParameterType)).ToArray();
+			DynamicMethod call = new DynamicMethod(name, null, types, typeof(Control), true);
 			ILGenerator il = call.GetILGenerator();
-			il.Emit(OpCodes.Ldarg_0);
-			il.Emit(OpCodes.Ldarg_1);
+			for (int index = 0; index < types.Length; index++)
+			{
+				il.Emit(OpCodes.Ldarg, (short)index);
+			}
 			il.Emit(OpCodes.Call, core);
 			il.Emit(OpCodes.Ret);
-			call.Invoke(null, new object[] { this, value });
+			call.Invoke(null, new object[] { this }.Concat(arguments).ToArray());
 		}
 
 		void ISupportInitialize.EndInit()

@@ -89,6 +89,24 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub AltKeyInTheMainFormRaisesNoError()
+        Dim thrown As Exception = Nothing
+        Dim report As New System.Threading.ThreadExceptionEventHandler(Sub(sender, e) thrown = e.Exception)
+        AddHandler Application.ThreadException, report
+        Try
+            Using mainForm As Form = CreateMainForm()
+                mainForm.Show()
+                ' Alt+H as the message loop hands it on (WM_SYSKEYDOWN); the form reads the key and
+                ' the modifiers held together, so Alt goes in with the key.
+                mainForm.PreProcessMessage(Message.Create(mainForm.Handle, &H104, CType(Keys.Alt Or Keys.H, IntPtr), IntPtr.Zero))
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, report
+        End Try
+        Assert.Null(thrown)
+    End Sub
+
+    <Fact>
     Public Sub CallOnADetachedControlNamesTheMember()
         Using control As New AxBICPLib.AxBiCp()
             Dim thrown As AxHost.InvalidActiveXStateException = Assert.Throws(Of AxHost.InvalidActiveXStateException)(Sub() control.SetColorFlag(True))
