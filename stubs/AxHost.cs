@@ -40,6 +40,15 @@ namespace AxBICPLib
 		}
 
 		/// <summary>
+		/// Claims no character, as Control's own ProcessMnemonic does, which Mono's AxHost replaces
+		/// with a throw. A form offers each typed character to its controls as a mnemonic.
+		/// </summary>
+		protected override bool ProcessMnemonic(char charCode)
+		{
+			return false;
+		}
+
+		/// <summary>
 		/// Calls Control's own method of that name on this control, passing over any override.
 		/// </summary>
 		private void CallControl(string name, params object[] arguments)

@@ -89,7 +89,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub AltKeyInTheMainFormRaisesNoError()
+    Public Sub KeysInTheMainFormRaiseNoError()
         Dim thrown As Exception = Nothing
         Dim report As New System.Threading.ThreadExceptionEventHandler(Sub(sender, e) thrown = e.Exception)
         AddHandler Application.ThreadException, report
@@ -99,6 +99,8 @@ Public Class ProgramTests
                 ' Alt+H as the message loop hands it on (WM_SYSKEYDOWN); the form reads the key and
                 ' the modifiers held together, so Alt goes in with the key.
                 mainForm.PreProcessMessage(Message.Create(mainForm.Handle, &H104, CType(Keys.Alt Or Keys.H, IntPtr), IntPtr.Zero))
+                ' A typed letter (WM_CHAR), which the form offers to its controls as a mnemonic.
+                mainForm.PreProcessMessage(Message.Create(mainForm.Handle, &H102, New IntPtr(AscW("a"c)), IntPtr.Zero))
             End Using
         Finally
             RemoveHandler Application.ThreadException, report
