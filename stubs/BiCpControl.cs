@@ -169,7 +169,8 @@ namespace AxBICPLib
 		/// <summary>
 		/// Draws each object's text at its place on a Letter page at the resolution that FaxDpi
 		/// carries (horizontal in its high word, vertical in its low word) and writes it as a TIFF:
-		/// RGB with the colour flag set, else one bit a pixel with fax compression.
+		/// RGB with the colour flag set, else one bit a pixel with fax compression. Returns false
+		/// when the file cannot be made.
 		/// </summary>
 		public bool SaveCpgToTiff(long Cpg, string File, int FaxDpi, int FileType)
 		{
@@ -189,7 +190,16 @@ namespace AxBICPLib
 					graphics.ScaleTransform(dpiX / 100f, dpiY / 100f);
 					graphics.FillPath(Brushes.Black, texts);
 				}
-				using (FileStream stream = new FileStream(File, FileMode.Create))
+				FileStream stream;
+				try
+				{
+					stream = new FileStream(File, FileMode.Create);
+				}
+				catch (Exception e) when (e is IOException || e is UnauthorizedAccessException)
+				{
+					return false;
+				}
+				using (stream)
 				using (Tiff tiff = Tiff.ClientOpen(File, "w", stream, new TiffStream()))
 				{
 					tiff.SetField(TiffTag.IMAGEWIDTH, page.Width);

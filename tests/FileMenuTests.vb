@@ -11,7 +11,7 @@ Public Class FileMenuTests
     Private Shared Function Export(ByVal templateText As String) As String
         Dim caption As String = Nothing
         Dim shipped As String = File.ReadAllText(Template)
-        File.Delete(Output)
+        If File.Exists(Output) Then File.Delete(Output)
         Try
             If templateText Is Nothing Then File.Delete(Template) Else File.WriteAllText(Template, templateText)
             Using mainForm As Form = ProgramTests.CreateMainForm()
@@ -69,6 +69,18 @@ Public Class FileMenuTests
     Public Sub ExportWithoutTheTemplateWarnsAndWritesNothing()
         Assert.Equal("Warning", Export(Nothing))
         Assert.False(File.Exists(Output))
+    End Sub
+
+    <Fact>
+    Public Sub ExportThatCannotWriteTheTiffSaysSo()
+        ' A folder where the TIFF goes, which the save cannot write over.
+        File.Delete(Output)
+        Directory.CreateDirectory(Output)
+        Try
+            Assert.Equal("Error", Export(File.ReadAllText(Template)))
+        Finally
+            Directory.Delete(Output)
+        End Try
     End Sub
 
     <Fact>

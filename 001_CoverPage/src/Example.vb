@@ -20,6 +20,7 @@ Public Class Example
         Dim i As Integer
         Dim cpgFileName As String
         Dim txt As String
+        Dim saved As Boolean
 
         'Tiff options:
         Dim tifOptions As Long
@@ -89,9 +90,15 @@ Public Class Example
         ' is no longer needed for loading.
         cpgFileName = cpgFileName + "\Blice1.tif"
 
-        ' Keep the save ahead of CloseCpg, since both take the handle i from LoadCpgFile.
-        BICP1.SaveCpgToTiff(i, cpgFileName, tifOptions, 0)
+        ' Keep the save ahead of CloseCpg, since both take the handle i from LoadCpgFile. Its
+        ' result tells whether Blice1.tif was written.
+        saved = BICP1.SaveCpgToTiff(i, cpgFileName, tifOptions, 0)
         BICP1.CloseCpg(i)
+        If Not saved Then
+            MessageBox.Show("Blice1.tif could not be generated in same directory where the .exe file is.", "Error", _
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         MessageBox.Show("Blice1.tif is generated in same directory where the .exe file is.", "Information", _
             MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
