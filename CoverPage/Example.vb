@@ -47,38 +47,38 @@ Public Class Example
         ' FindFirst already selects the first object, so the body runs before FindNext is tested.
         ' A test at the top of the loop would advance past that first object.
         Do
-            ' Only edit boxes are filled. Other object types, and edit boxes of type 9 or above
-            ' 11, are left untouched here.
-            If BICP1.GetPropObjType = 2 Then                'EDIT_BOX
+            ' Only edit boxes are filled. Other object types, and edit boxes of the cover-page
+            ' types not listed below, are left untouched here.
+            If BICP1.GetPropObjType = BICPLib.enumObjectType.cpotNote Then   'EDIT_BOX
                 Select Case BICP1.GetPropCpType
-                    Case 1                                  'FROM_NAME
+                    Case BICPLib.enumNoteType.cpntFromName
                         txt = "Alex Miller"
                         BICP1.SetPropText(i, txt)
-                    Case 2                                  'FROM_COMPANY
+                    Case BICPLib.enumNoteType.cpntFromComp
                         txt = "Contoso Ltd."
                         BICP1.SetPropText(i, txt)
-                    Case 3                                  'FROM_PHONE
+                    Case BICPLib.enumNoteType.cpntFromPhone
                         txt = "1234567"
                         BICP1.SetPropText(i, txt)
-                    Case 4                                  'FROM_FAX
+                    Case BICPLib.enumNoteType.cpntFromFax
                         txt = "2345678"
                         BICP1.SetPropText(i, txt)
-                    Case 5                                  'TO_NAME
+                    Case BICPLib.enumNoteType.cpntToName
                         txt = "Dana Miller"
                         BICP1.SetPropText(i, txt)
-                    Case 6                                  'TO_COMPANY
+                    Case BICPLib.enumNoteType.cpntToComp
                         txt = "Contoso Ltd."
                         BICP1.SetPropText(i, txt)
-                    Case 7                                  'TO_PHONE
+                    Case BICPLib.enumNoteType.cpntToPhone
                         txt = "7654321"
                         BICP1.SetPropText(i, txt)
-                    Case 8                                  'TO_FAX
+                    Case BICPLib.enumNoteType.cpntToFax
                         txt = "8765432"
                         BICP1.SetPropText(i, txt)
-                    Case 10                                 'SUBJECT
+                    Case BICPLib.enumNoteType.cpntSubj
                         txt = "Meeting"
                         BICP1.SetPropText(i, txt)
-                    Case 11                                 'COMMENTS
+                    Case BICPLib.enumNoteType.cpntComm
                         txt = ""
                         BICP1.SetPropText(i, txt)
                 End Select

@@ -38,7 +38,7 @@ Public Class FileMenuTests
             Dim cpg As Long = control.LoadCpgFile(Template)
             control.FindFirst(cpg)
             Do
-                If control.GetPropObjType() = 2 AndAlso texts.ContainsKey(control.GetPropCpType()) Then
+                If control.GetPropObjType() = BICPLib.enumObjectType.cpotNote AndAlso texts.ContainsKey(control.GetPropCpType()) Then
                     control.SetPropText(cpg, texts(control.GetPropCpType()))
                 End If
             Loop While control.FindNext(cpg)
