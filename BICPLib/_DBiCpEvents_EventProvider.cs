@@ -23,7 +23,7 @@ namespace BICPLib
                         239, 87, 207, 17});
             // A failed lookup throws, so the connection point and sink list stay unset.
             m_ConnectionPointContainer.FindConnectionPoint(ref riid, out pCP);
-            m_ConnectionPoint = (IConnectionPoint)pCP;
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new ArrayList();
         }
         public _DBiCpEvents_EventProvider(System.Object RCW)
